@@ -31,6 +31,32 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Sub ReopensWithStoredLanguageAndTheme()
+        Ui.Run(Sub()
+                   My.Forms.Form1.Show()
+                   My.Forms.Form1.SettingsToolStripMenuItem.PerformClick()
+                   My.Forms.Form7.TabControl1.SelectedTab = My.Forms.Form7.TabPage3
+                   My.Forms.Form7.RadioButton2.Checked = True
+                   My.Forms.Form7.Button5.PerformClick()
+                   My.Forms.Form7.TabControl1.SelectedTab = My.Forms.Form7.TabPage2
+                   My.Forms.Form7.Button8.PerformClick()
+                   ' A restart: the program saves on exit, the next start reads the stored file.
+                   My.Settings.Save()
+                   My.Settings.Reload()
+                   Dim again As New Form1()
+                   again.Show()
+                   Assert.Equal("Bestand", again.FileToolStripMenuItem.Text)
+                   Assert.Equal("Instellingen", again.SettingsToolStripMenuItem.Text)
+                   Assert.Equal("Ga", again.Button6.Text)
+                   Assert.Equal("klaar", again.ToolStripStatusLabel1.Text)
+                   Assert.Equal(Color.Gold, again.BackColor)
+                   Assert.Equal(Color.Gold, again.MenuStrip1.BackColor)
+                   Assert.Equal(Color.SkyBlue, again.ComboBox1.BackColor)
+                   Assert.Equal(Color.Gold, again.RadioButton1.ForeColor)
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub GoShowsTypedAddress()
         Ui.Run(Sub()
                    Dim main = My.Forms.Form1

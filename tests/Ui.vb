@@ -5,14 +5,20 @@ Friend Module Ui
 
     ''' <summary>
     ''' Default form instances belong to their thread, so a new thread starts with fresh windows.
-    ''' Settings go back to their defaults first; every window still open is closed afterwards.
+    ''' The stored settings file is removed first and the defaults read again, as on a first start
+    ''' (the file is the tests' own, under the fresh HOME that tests/run.sh sets); every window
+    ''' still open is closed afterwards.
     ''' </summary>
     Sub Run(body As Action)
         Dim failure As Exception = Nothing
         Dim worker As New Threading.Thread(
             Sub()
                 Try
-                    My.Settings.Reset()
+                    Dim stored = IO.Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData))
+                    For Each folder In stored.GetDirectories("DuckWebBrowser.Tests*", IO.SearchOption.AllDirectories)
+                        folder.Delete(True)
+                    Next
+                    My.Settings.Reload()
                     body()
                 Catch ex As Exception
                     failure = ex
