@@ -187,9 +187,16 @@ Public Class Form7
         Next
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Me.TextBox1.Text = Form1.WebBrowser1.Document.Url.AbsoluteUri
 
+    End Sub
+
+    ''' <summary>
+    ''' Cancel closes the window and stores nothing.
+    ''' </summary>
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        Me.Close()
     End Sub
 
     Private Sub TabPage3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage3.Click
@@ -1000,7 +1007,7 @@ Public Class Form7
         Me.TabPage3.BackColor = Color.LimeGreen
     End Sub
 
-    Private Sub Button6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         My.Settings.CurTheme.Clear()
         My.Settings.CurTheme.Add("SkyBlue")
         Me.PictureBox5.Visible = False
@@ -1089,8 +1096,9 @@ Public Class Form7
     End Sub
 
     ''' <summary>
-    ''' Handles the Sky Blue button. It shows only the fifth marker and recolours Form1 and this
-    ''' window.
+    ''' Handles the Sky Blue button after Button6_Click_1, which stores "SkyBlue" and recolours
+    ''' Form2, bookmarks, Form4 and this window. It shows only the fifth marker and gives Form1
+    ''' and this window their Sky Blue colours.
     ''' </summary>
     Private Sub Button6_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         Me.PictureBox5.Visible = True

@@ -51,10 +51,11 @@ Public Class bookmarks
 
 
         ' Splitting through the hidden multiline box turns the stored text into one list entry per
-        ' line, in saved order.
+        ' address, in saved order. The newline that each address follows leaves an empty line, which
+        ' is no entry.
         For Each line In tt.Lines
 
-            ListBox1.Items.Add(line)
+            If line <> "" Then ListBox1.Items.Add(line)
 
         Next
     End Sub

@@ -33,4 +33,24 @@ Friend Module Ui
         worker.Join()
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
+
+    ''' <summary>
+    ''' Runs an action that opens message boxes, closing each box as it shows, and returns their
+    ''' texts in order.
+    ''' </summary>
+    Function Messages(action As Action) As List(Of String)
+        Dim texts As New List(Of String)
+        Dim closer As New Timer With {.Interval = 50}
+        AddHandler closer.Tick,
+            Sub()
+                For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+                    texts.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
+                    box.Close()
+                Next
+            End Sub
+        closer.Start()
+        action()
+        closer.Dispose()
+        Return texts
+    End Function
 End Module
