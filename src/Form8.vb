@@ -35,7 +35,7 @@ Public Class Form8
                 smclient.Credentials = New  _
                 System.Net.NetworkCredential("registration@mailhost.example", "YOUR_SMTP_PASSWORD") ' login of the no-reply adress
                 smclient.Port = 587 'the smtp port witch will be used 
-                smclient.Host = "smtp.gmail.com" ' the smtp host
+                smclient.Host = My.Settings.SmtpHost ' the smtp host, an application setting in app.config
                 smclient.EnableSsl = True
 
                 Dim message = New MailMessage() ' create a new message
@@ -56,5 +56,9 @@ Public Class Form8
                 Form6.Close()
             End If
         End If
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Me.Close() ' Register Later closes this window
     End Sub
 End Class
