@@ -75,6 +75,8 @@ Public Class Form1
         ' An unknown theme name leaves the designer colours.
         If My.Settings.CurTheme.Contains("Regular") Then
             ShowTheme(Color.Empty, Color.Black, Color.White, Color.Black, Color.Black)
+            ' As in Form7's Regular: an empty colour would show the status strip black.
+            Me.StatusStrip1.BackColor = SystemColors.Control
         ElseIf My.Settings.CurTheme.Contains("Gray") Then
             ShowTheme(Color.Gray, Color.Black, Color.White, Color.Black, Color.Black)
         ElseIf My.Settings.CurTheme.Contains("Gold") Then

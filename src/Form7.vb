@@ -727,8 +727,9 @@ Public Class Form7
         Me.PictureBox3.Visible = False
         Me.PictureBox4.Visible = False
         Me.PictureBox5.Visible = False
-        ' Color.Empty returns Form1 and its strips to their default colours rather than a fixed
-        ' white.
+        ' Color.Empty returns Form1 and its menu strip to their default colours rather than a fixed
+        ' white; the status strip would keep an empty colour and show black, so it is given its
+        ' default colour, SystemColors.Control.
         Form1.BackColor = Color.Empty
         Form1.RadioButton1.ForeColor = Color.Black
         Form1.RadioButton2.ForeColor = Color.Black
@@ -737,7 +738,7 @@ Public Class Form7
         Form1.ComboBox2.BackColor = Color.White
         Form1.ComboBox1.ForeColor = Color.Black
         Form1.ComboBox2.ForeColor = Color.Black
-        Form1.StatusStrip1.BackColor = Color.Empty
+        Form1.StatusStrip1.BackColor = SystemColors.Control
         Form1.MenuStrip1.BackColor = Color.Empty
         Form1.FileToolStripMenuItem.ForeColor = Color.Black
         Form1.ExtraToolStripMenuItem.ForeColor = Color.Black

@@ -81,6 +81,7 @@ Public Class SettingsTests
                        Assert.Equal({theme.Item2}, My.Settings.CurTheme.Cast(Of String)())
                        Assert.Equal({theme.Item3}, markers.Where(Function(m) settings.TabPage2.Controls(m).Visible))
                        Assert.Equal(theme.Item4, My.Forms.Form1.BackColor)
+                       Assert.Equal(theme.Item4, My.Forms.Form1.StatusStrip1.BackColor)
                        Assert.Equal(theme.Item4, My.Forms.bookmarks.BackColor)
                        Assert.Equal(theme.Item5, settings.TabPage2.BackColor)
 
@@ -95,6 +96,10 @@ Public Class SettingsTests
                        settings.Close()
                        My.Forms.bookmarks.Close()
                    Next
+                   ' Regular, stored last, read back on the next start.
+                   Dim again As New Form1()
+                   again.Show()
+                   Assert.Equal(regular, again.StatusStrip1.BackColor)
                End Sub)
     End Sub
 
