@@ -80,7 +80,7 @@ Public Class Form1
         ElseIf My.Settings.CurTheme.Contains("Gray") Then
             ShowTheme(Color.Gray, Color.Black, Color.White, Color.Black, Color.Black)
         ElseIf My.Settings.CurTheme.Contains("Gold") Then
-            ShowTheme(Color.Gold, Color.Gold, Color.SkyBlue, Color.Black, Color.Black)
+            ShowTheme(Color.Gold, Color.Black, Color.SkyBlue, Color.Black, Color.Black)
         ElseIf My.Settings.CurTheme.Contains("Lime") Then
             ShowTheme(Color.LimeGreen, Color.Black, Color.SkyBlue, Color.Black, Color.Black)
         ElseIf My.Settings.CurTheme.Contains("SkyBlue") Then
@@ -120,7 +120,7 @@ Public Class Form1
         Me.WebBrowser1.Navigate(Me.ComboBox1.Text)
     End Sub
 
-    ' The address box always shows the page's address, which Add in the Bookmarks window stores.
+    ' The address box always shows the page's address.
     Private Sub WebBrowser1_Navigated(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserNavigatedEventArgs) Handles WebBrowser1.Navigated
         Me.ComboBox1.Text = Me.WebBrowser1.Url.AbsoluteUri
     End Sub

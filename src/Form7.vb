@@ -293,7 +293,6 @@ Public Class Form7
             Me.RadioButton2.Text = "Dutch"
             Me.RadioButton3.Text = "French"
             Me.RadioButton4.Text = "German"
-            My.Settings.NoUrl.Add("Please enter a valide URL")
             My.Settings.NoEmail.Add("Please enter a valide email address")
             My.Settings.NoHomepage.Add("Please enter a valide URL")
             My.Settings.NoMessage.Add("Please enter a message")
@@ -748,6 +747,7 @@ Public Class Form7
         Form1.HelpToolStripMenuItem.ForeColor = Color.Black
 
 
+        Form2.BackColor = Color.Empty
         Form2.ComboBox1.ForeColor = Color.Black
         Form2.Label1.ForeColor = Color.Black
         Form2.Label2.ForeColor = Color.Black
@@ -871,9 +871,9 @@ Public Class Form7
         Me.PictureBox4.Visible = False
         Me.PictureBox5.Visible = False
         Form1.BackColor = Color.Gold
-        Form1.RadioButton1.ForeColor = Color.Gold
-        Form1.RadioButton2.ForeColor = Color.Gold
-        Form1.RadioButton3.ForeColor = Color.Gold
+        Form1.RadioButton1.ForeColor = Color.Black
+        Form1.RadioButton2.ForeColor = Color.Black
+        Form1.RadioButton3.ForeColor = Color.Black
         Form1.ComboBox1.BackColor = Color.SkyBlue
         Form1.ComboBox2.BackColor = Color.SkyBlue
         Form1.ComboBox1.ForeColor = Color.Black
@@ -1107,7 +1107,7 @@ Public Class Form7
         Me.PictureBox2.Visible = False
         Me.PictureBox3.Visible = False
         Me.PictureBox4.Visible = False
-        Me.BackColor = Color.White
+        Me.BackColor = Color.SkyBlue
         Me.ForeColor = Color.Empty
 
         Form1.BackColor = Color.SkyBlue

@@ -62,10 +62,12 @@ Public Class bookmarks
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
-        ListBox1.Items.Add(CType(Form1.TabControl1.SelectedTab.Controls(0), WebBrowser).Document.Url.AbsoluteUri)
+        Dim address As String = CType(Form1.TabControl1.SelectedTab.Controls(0), WebBrowser).Document.Url.AbsoluteUri
+        ListBox1.Items.Add(address)
 
-        ' Each addition writes a newline and then the address, keeping one entry per line.
-        My.Settings.form3 = My.Settings.form3 & vbNewLine & Form1.ComboBox1.Text
+        ' Each addition writes a newline and then the address that the list shows, keeping one
+        ' entry per line.
+        My.Settings.form3 = My.Settings.form3 & vbNewLine & address
         My.Settings.Save()
 
     End Sub

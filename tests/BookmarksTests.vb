@@ -40,10 +40,14 @@ Public Class BookmarksTests
     Sub AddListsAndStoresCurrentPage()
         Ui.Run(Sub()
                    AddBookmarks("http://one.example/", "http://two.example/")
-                   Assert.Equal({"http://one.example/", "http://two.example/"}, My.Forms.bookmarks.ListBox1.Items.Cast(Of String)())
-                   Assert.Equal({"http://one.example/", "http://two.example/"}, Reopen().ListBox1.Items.Cast(Of String)())
+                   ' An address typed but not gone to is not the page shown, so it is not what Add takes.
+                   My.Forms.Form1.ComboBox1.Text = "http://typed.example/"
+                   My.Forms.bookmarks.Button1.PerformClick()
+                   Dim expected = {"http://one.example/", "http://two.example/", "http://two.example/"}
+                   Assert.Equal(expected, My.Forms.bookmarks.ListBox1.Items.Cast(Of String)())
+                   Assert.Equal(expected, Reopen().ListBox1.Items.Cast(Of String)())
                    My.Settings.Reload()
-                   Assert.Equal({"http://one.example/", "http://two.example/"}, Reopen().ListBox1.Items.Cast(Of String)())
+                   Assert.Equal(expected, Reopen().ListBox1.Items.Cast(Of String)())
                End Sub)
     End Sub
 

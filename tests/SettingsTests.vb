@@ -83,6 +83,7 @@ Public Class SettingsTests
                        Assert.Equal(theme.Item4, My.Forms.Form1.BackColor)
                        Assert.Equal(theme.Item4, My.Forms.Form1.StatusStrip1.BackColor)
                        Assert.Equal(theme.Item4, My.Forms.bookmarks.BackColor)
+                       Assert.Equal(theme.Item4, settings.BackColor)
                        Assert.Equal(theme.Item5, settings.TabPage2.BackColor)
 
                        settings.Close()

@@ -52,7 +52,7 @@ Public Class StartTests
                    Assert.Equal(Color.Gold, again.BackColor)
                    Assert.Equal(Color.Gold, again.MenuStrip1.BackColor)
                    Assert.Equal(Color.SkyBlue, again.ComboBox1.BackColor)
-                   Assert.Equal(Color.Gold, again.RadioButton1.ForeColor)
+                   Assert.Equal(Color.Black, again.RadioButton1.ForeColor)
                End Sub)
     End Sub
 
