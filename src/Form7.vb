@@ -760,8 +760,8 @@ Public Class Form7
         Form2.TextBox2.ForeColor = Color.Black
 
         bookmarks.BackColor = Color.Empty
-        bookmarks.tt.BackColor = Color.White
-        bookmarks.tt.ForeColor = Color.Black
+        bookmarks.BookmarksTextBox.BackColor = Color.White
+        bookmarks.BookmarksTextBox.ForeColor = Color.Black
 
         Form4.BackColor = Color.Empty
         Form4.TextBox1.BackColor = Color.White
@@ -829,8 +829,8 @@ Public Class Form7
         Form2.TextBox2.ForeColor = Color.Black
 
         bookmarks.BackColor = Color.Gray
-        bookmarks.tt.BackColor = Color.White
-        bookmarks.tt.ForeColor = Color.Black
+        bookmarks.BookmarksTextBox.BackColor = Color.White
+        bookmarks.BookmarksTextBox.ForeColor = Color.Black
 
         Form4.BackColor = Color.Gray
         Form4.TextBox1.BackColor = Color.White
@@ -903,8 +903,8 @@ Public Class Form7
 
 
         bookmarks.BackColor = Color.Gold
-        bookmarks.tt.BackColor = Color.SkyBlue
-        bookmarks.tt.ForeColor = Color.Black
+        bookmarks.BookmarksTextBox.BackColor = Color.SkyBlue
+        bookmarks.BookmarksTextBox.ForeColor = Color.Black
 
 
         Form4.BackColor = Color.Gold
@@ -978,8 +978,8 @@ Public Class Form7
 
 
         bookmarks.BackColor = Color.LimeGreen
-        bookmarks.tt.BackColor = Color.SkyBlue
-        bookmarks.tt.ForeColor = Color.Black
+        bookmarks.BookmarksTextBox.BackColor = Color.SkyBlue
+        bookmarks.BookmarksTextBox.ForeColor = Color.Black
       
 
         Form4.BackColor = Color.LimeGreen
@@ -1050,8 +1050,8 @@ Public Class Form7
 
 
         bookmarks.BackColor = Color.SkyBlue
-        bookmarks.tt.BackColor = Color.LimeGreen
-        bookmarks.tt.ForeColor = Color.SkyBlue
+        bookmarks.BookmarksTextBox.BackColor = Color.LimeGreen
+        bookmarks.BookmarksTextBox.ForeColor = Color.SkyBlue
       
         Form4.BackColor = Color.SkyBlue
         Form4.TextBox1.BackColor = Color.SkyBlue

@@ -27,7 +27,7 @@ Partial Class bookmarks
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Button3 = New System.Windows.Forms.Button()
-        Me.tt = New System.Windows.Forms.TextBox()
+        Me.BookmarksTextBox = New System.Windows.Forms.TextBox()
         Me.SuspendLayout()
         '
         'ListBox1
@@ -65,21 +65,21 @@ Partial Class bookmarks
         Me.Button3.Text = "Remove all"
         Me.Button3.UseVisualStyleBackColor = True
         '
-        'tt
+        'BookmarksTextBox
         '
-        Me.tt.Location = New System.Drawing.Point(398, 12)
-        Me.tt.Multiline = True
-        Me.tt.Name = "tt"
-        Me.tt.Size = New System.Drawing.Size(9, 13)
-        Me.tt.TabIndex = 8
-        Me.tt.Visible = False
+        Me.BookmarksTextBox.Location = New System.Drawing.Point(398, 12)
+        Me.BookmarksTextBox.Multiline = True
+        Me.BookmarksTextBox.Name = "BookmarksTextBox"
+        Me.BookmarksTextBox.Size = New System.Drawing.Size(9, 13)
+        Me.BookmarksTextBox.TabIndex = 8
+        Me.BookmarksTextBox.Visible = False
         '
         'bookmarks
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(485, 359)
-        Me.Controls.Add(Me.tt)
+        Me.Controls.Add(Me.BookmarksTextBox)
         Me.Controls.Add(Me.Button3)
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Button1)
@@ -95,5 +95,5 @@ Partial Class bookmarks
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents Button3 As System.Windows.Forms.Button
-    Friend WithEvents tt As System.Windows.Forms.TextBox
+    Friend WithEvents BookmarksTextBox As System.Windows.Forms.TextBox
 End Class

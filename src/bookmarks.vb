@@ -6,24 +6,24 @@ Public Class bookmarks
         ' The first theme name found in CurTheme wins; with no match the designer colours stay.
         If My.Settings.CurTheme.Contains("Regular") Then
             Me.BackColor = Color.Empty
-            tt.BackColor = Color.White
-            tt.ForeColor = Color.Black
+            BookmarksTextBox.BackColor = Color.White
+            BookmarksTextBox.ForeColor = Color.Black
         ElseIf My.Settings.CurTheme.Contains("Gray") Then
             Me.BackColor = Color.Gray
-            tt.BackColor = Color.White
-            tt.ForeColor = Color.Black
+            BookmarksTextBox.BackColor = Color.White
+            BookmarksTextBox.ForeColor = Color.Black
         ElseIf My.Settings.CurTheme.Contains("Gold") Then
             Me.BackColor = Color.Gold
-            tt.BackColor = Color.SkyBlue
-            tt.ForeColor = Color.Black
+            BookmarksTextBox.BackColor = Color.SkyBlue
+            BookmarksTextBox.ForeColor = Color.Black
         ElseIf My.Settings.CurTheme.Contains("Lime") Then
             Me.BackColor = Color.LimeGreen
-            tt.BackColor = Color.SkyBlue
-            tt.ForeColor = Color.Black
+            BookmarksTextBox.BackColor = Color.SkyBlue
+            BookmarksTextBox.ForeColor = Color.Black
         ElseIf My.Settings.CurTheme.Contains("SkyBlue") Then
             Me.BackColor = Color.SkyBlue
-            tt.BackColor = Color.LimeGreen
-            tt.ForeColor = Color.SkyBlue
+            BookmarksTextBox.BackColor = Color.LimeGreen
+            BookmarksTextBox.ForeColor = Color.SkyBlue
         End If
 
         ' Each loop keeps only the last string of its collection as the label; an empty collection
@@ -44,16 +44,16 @@ Public Class bookmarks
             Me.Button3.Text = item
         Next
 
-        tt.Hide()
+        BookmarksTextBox.Hide()
 
         Form1.ComboBox1.Text = Form1.WebBrowser1.Url.AbsoluteUri
-        tt.Text = My.Settings.form3
+        BookmarksTextBox.Text = My.Settings.form3
 
 
         ' Splitting through the hidden multiline box turns the stored text into one list entry per
         ' address, in saved order. The newline that each address follows leaves an empty line, which
         ' is no entry.
-        For Each line In tt.Lines
+        For Each line In BookmarksTextBox.Lines
 
             If line <> "" Then ListBox1.Items.Add(line)
 
