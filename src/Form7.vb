@@ -113,9 +113,7 @@ Public Class Form7
             Me.Label1.ForeColor = Color.Black
             Me.Label2.ForeColor = Color.Black
             Me.TextBox1.BackColor = Color.White
-            ' Visual Basic names are case-insensitive, so this is the same TextBox1 as on the
-            ' other lines.
-            Me.textbox1.ForeColor = Color.Black
+            Me.TextBox1.ForeColor = Color.Black
             Me.TabPage1.BackColor = Color.Empty
             Me.TabPage2.BackColor = Color.Empty
             Me.TabPage3.BackColor = Color.Empty

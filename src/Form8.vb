@@ -31,7 +31,6 @@ Public Class Form8
                 My.Settings.RegMail.Add(TextBox1.Text & TextBox2.Text & TextBox3.Text & TextBox4.Text & TextBox5.Text & TextBox6.Text & TextBox7.Text & ComboBox1.SelectedItem.ToString) 'Add all the text to the Regmail list
 
                 Dim smclient As New SmtpClient()
-                Dim mymessage As New MailMessage
                 smclient.Credentials = New  _
                 System.Net.NetworkCredential("registration@mailhost.example", "YOUR_SMTP_PASSWORD") ' login of the no-reply adress
                 smclient.Port = 587 'the smtp port witch will be used 

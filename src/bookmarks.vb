@@ -96,13 +96,13 @@ Public Class bookmarks
             ListBox1.Items.RemoveAt(ListBox1.SelectedIndex)
         End If
 
-        Dim asd As String
+        Dim address As String
         My.Settings.form3 = ""
 
         ' The stored text is rebuilt from the remaining entries, each preceded by vbNewLine, so
         ' the setting matches the list.
-        For Each asd In ListBox1.Items
-            My.Settings.form3 = My.Settings.form3 & vbNewLine & asd
+        For Each address In ListBox1.Items
+            My.Settings.form3 = My.Settings.form3 & vbNewLine & address
 
         Next
         My.Settings.Save()
